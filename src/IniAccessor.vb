@@ -24,10 +24,10 @@ Public Class iniAccessor
     ''' <param name="lpFileName">iniファイル名</param>
     ''' <returns>書き込みの成否</returns>
     Declare Function WritePrivateProfileString Lib "KERNEL32.DLL" Alias "WritePrivateProfileStringA" ( _
-        ByVal lpAppName As String, _
-        ByVal lpKeyName As String, _
-        ByVal lpString As String, _
-        ByVal lpFileName As String) As Integer
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpAppName As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpString As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpFileName As String) As Integer
 
     ''' <summary> INIファイルのセクション内キーを取得する </summary>
     ''' <param name="lpAppName">セクション名</param>
@@ -38,16 +38,16 @@ Public Class iniAccessor
     ''' <param name="lpFileName">iniファイル名</param>
     ''' <returns>読み込んだ文字列の長さ</returns>
     Declare Function GetPrivateProfileString Lib "KERNEL32.DLL" Alias "GetPrivateProfileStringA" ( _
-        ByVal lpAppName As String, _
-        ByVal lpKeyName As String, _
-        ByVal lpDefValue As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpAppName As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpDefValue As String, _
         ByVal lpReturnedString As String, _
         ByVal nSize As Integer, _
-        ByVal lpFileName As String) As Integer
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpFileName As String) As Integer
 
 
     Public Sub New()
-        iniFILE = GetAppPath() + "calori.ini"
+        iniFILE = GetAppPath() + "\calori.ini"
         ' An empty default makes a missing key or file read as "".
         _名前 = IniFileRead(PREFERENCE_SECTION, key名前, "", iniFILE)
         _身長 = IniFileRead(PREFERENCE_SECTION, key身長, "", iniFILE)

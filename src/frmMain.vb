@@ -222,6 +222,8 @@ Public Class frmMain
                 frm質問体重.ShowDialog(Me)
                 txt体重.Value = frm質問体重.txt体重.Value
             End If
+            access.身長 = txt身長.Value
+            access.体重 = txt体重.Value
             access = Nothing
 
             ' The five ImageList frames are shown on the UI thread. DoEvents repaints between the

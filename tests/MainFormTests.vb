@@ -37,4 +37,40 @@ Public Class MainFormTests
             Assert.False(pane.YAxis.IsVisible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub LaterStartAsksOnlyTodaysWeightPrefilledWithTheLast()
+        Dim ini As New iniAccessor()
+        ini.身長 = "160"
+        ini.体重 = "60"
+        Dim forms = Global.caloryFree.My.MyProject.Forms
+        Dim asked As New List(Of String)
+        Dim prefilled As Decimal
+        Dim answerHeight As EventHandler = Sub(sender, e)
+                                               asked.Add("身長")
+                                               forms.frm質問身長.Close()
+                                           End Sub
+        Dim answerWeight As EventHandler = Sub(sender, e)
+                                               Dim dialog = forms.frm質問体重
+                                               asked.Add(dialog.lbl質問.Text)
+                                               prefilled = dialog.txt体重.Value
+                                               dialog.txt体重.Value = 62
+                                               dialog.Close()
+                                           End Sub
+        AddHandler forms.frm質問身長.Shown, answerHeight
+        AddHandler forms.frm質問体重.Shown, answerWeight
+        Try
+            Using f As New frmMain()
+                f.Show()
+                Assert.Equal({"今日の体重を入力してね"}, asked)
+                Assert.Equal(60D, prefilled)
+                Assert.Equal(160D, f.txt身長.Value)
+                Assert.Equal(62D, f.txt体重.Value)
+                Assert.Equal("62", New iniAccessor().体重)
+            End Using
+        Finally
+            RemoveHandler forms.frm質問身長.Shown, answerHeight
+            RemoveHandler forms.frm質問体重.Shown, answerWeight
+        End Try
+    End Sub
 End Class
