@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Windows.Forms
 Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
