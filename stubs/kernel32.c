@@ -1,7 +1,6 @@
 /* Stand-in for KERNEL32.DLL, which is not to be had off Windows: only the two INI functions that
  * iniAccessor calls, over "key=value" lines under "[section]" lines. caloryFree.exe.config maps
  * KERNEL32.DLL to this library under Mono. */
-#define _GNU_SOURCE
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
