@@ -6,18 +6,17 @@ Module Module2
     ''' </summary>
     Public Sub mailSend(ByVal addressFrom As String, ByVal addressTo As String, ByVal title As String, ByVal body As String)
 
-        ' Every exception, including send failures and bad addresses, is swallowed, so callers
-        ' cannot tell whether mail went out.
+        ' Every exception, including send failures and bad addresses, is passed on to the caller.
         Try
 
             ' A recipient of Nothing also equals "" here, so nothing is sent.
             If addressTo = "" Then
                 Return
             End If
-            Dim myMail As System.Net.Mail.MailMessage = New System.Net.Mail.MailMessage(addressFrom, addressTo, title, body)
+            Using myMail As System.Net.Mail.MailMessage = New System.Net.Mail.MailMessage(addressFrom, addressTo, title, body)
             ' With no host given, SmtpClient takes its settings from the application
             ' configuration.
-            Dim mySMTP As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
+            Using mySMTP As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
 
             Dim ini As iniAccessor = New iniAccessor()
             ini = Nothing
@@ -26,8 +25,10 @@ Module Module2
             mySMTP.EnableSsl = False
             'メールの送信
             mySMTP.Send(myMail)
-            myMail.Dispose()
+            End Using
+            End Using
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
