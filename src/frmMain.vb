@@ -95,7 +95,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             'アニメーションのみ
             PicAnim.ImageLocation = GetAppPath() + "\初心者くま目パチ.GIF.gif"
@@ -171,7 +171,7 @@ Public Class frmMain
         End Try
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnもう一度.Click
+    Private Sub btnもう一度_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnもう一度.Click
         質問()
     End Sub
 
