@@ -63,7 +63,6 @@ Public Class iniAccessor
         ByVal Filename As String) As String
 
         Dim s As String
-        Dim retS As String
 
         ' Values of 255 characters or more come back cut to 254, leaving room for the terminating
         ' null.
@@ -71,8 +70,7 @@ Public Class iniAccessor
         GetPrivateProfileString(SecName, KeyName, DefValue, s, Len(s), Filename)
         ' Keeps the text before the first null, e.g. "abc" followed by a null and padding gives
         ' "abc".
-        retS = Microsoft.VisualBasic.Left(s, InStr(s, vbNullChar) - 1)
-        Return retS
+        Return Microsoft.VisualBasic.Left(s, InStr(s, vbNullChar) - 1)
     End Function
 
     ''' <summary> INIファイルへ書き込む </summary>

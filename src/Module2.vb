@@ -18,9 +18,6 @@ Module Module2
             ' configuration.
             Using mySMTP As System.Net.Mail.SmtpClient = New System.Net.Mail.SmtpClient()
 
-            Dim ini As iniAccessor = New iniAccessor()
-            ini = Nothing
-
             'SSL
             mySMTP.EnableSsl = False
             'メールの送信

@@ -25,8 +25,8 @@ Public Class frmMain
             txtBMI.Text = getBMI(txt身長.Value, txt体重.Value)
             ' The calorie range is 25 to 30 kcal per kg of standard weight. For 56.32 kg that is
             ' 1408 to 1689.6.
-            txt標準カロリーmin.Text = CDbl(txt標準体重.Text) * CDbl(25)
-            txt標準カロリーmax.Text = CDbl(txt標準体重.Text) * CDbl(30)
+            txt標準カロリーmin.Text = CDbl(txt標準体重.Text) * 25
+            txt標準カロリーmax.Text = CDbl(txt標準体重.Text) * 30
         Catch ex As Exception
             MsgBox(ex.Message + vbCrLf + ex.StackTrace)
         End Try
