@@ -6,9 +6,6 @@ Module Module2
     ''' </summary>
     Public Sub mailSend(ByVal addressFrom As String, ByVal addressTo As String, ByVal title As String, ByVal body As String)
 
-        ' Every exception, including send failures and bad addresses, is passed on to the caller.
-        Try
-
             ' A recipient of Nothing also equals "" here, so nothing is sent.
             If addressTo = "" Then
                 Return
@@ -24,9 +21,6 @@ Module Module2
             mySMTP.Send(myMail)
             End Using
             End Using
-        Catch ex As Exception
-            Throw
-        End Try
 
     End Sub
     Public Function GetAppPath() As String
